@@ -8,6 +8,9 @@ Partial Class Form1
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
+                ' Mono's NotifyIcon does not join the container it is given: dispose it here, or its
+                ' finalizer hangs or crashes the exit.
+                NotifyIcon1.Dispose()
             End If
         Finally
             MyBase.Dispose(disposing)
