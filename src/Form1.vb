@@ -13,8 +13,8 @@ Public Class Form1
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' The first NextValue on a new counter reads 0, so the first tick shows 0%. The Single
-        ' goes through a string into Integer, so the fraction is rounded away.
-        Me.PercentualeCpuIntera = PercentualeCpu.NextValue.ToString
+        ' is rounded to a whole Integer.
+        Me.PercentualeCpuIntera = PercentualeCpu.NextValue
         ' The bar keeps its default 0–100 range, so only values in that range are accepted.
         ProgressBar1.Value = PercentualeCpuIntera
         lblPercentualeCpuUso.Text = Me.PercentualeCpuIntera.ToString & "%"
@@ -61,18 +61,15 @@ Public Class Form1
         ' No border means locked. FixedDialog adds a title bar to drag by.
         If FormBorderStyle = Windows.Forms.FormBorderStyle.None Then
             Me.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedDialog
-            Dim largUnita, altUnita As Integer
-            Dim altX, altY As Double
-            Dim PosizioneUnitaFamiliare As Point
-            altUnita = My.Computer.Screen.WorkingArea.Height
-            largUnita = My.Computer.Screen.WorkingArea.Width
+            Dim largSchermo, altSchermo As Integer
+            Dim PosizioneCentro As Point
+            altSchermo = My.Computer.Screen.WorkingArea.Height
+            largSchermo = My.Computer.Screen.WorkingArea.Width
             ' The top-left corner goes to the centre of the working area, e.g. 1280 × 760 gives
             ' (640, 380).
-            altX = largUnita / 2
-            altY = altUnita / 2
-            PosizioneUnitaFamiliare.X = altX
-            PosizioneUnitaFamiliare.Y = altY
-            Me.Location = PosizioneUnitaFamiliare
+            PosizioneCentro.X = largSchermo / 2
+            PosizioneCentro.Y = altSchermo / 2
+            Me.Location = PosizioneCentro
 
         Else
             Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
